@@ -8,6 +8,52 @@ Partial Public Class Form1
     Friend WithEvents TextBox51 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox52 As System.Windows.Forms.TextBox
 
+#Region "deklaracje"
+
+    Dim nazwa As String
+
+    'pierwsza os
+    Dim masa As Double
+    Dim droga As Double
+    Dim czas As Double
+    Dim promien As Double
+    Dim predkosc As Double
+    Dim wsptarcia As Double
+    Dim mocserwa As Double
+    Dim moment As Double
+    Dim przelozenie As Double
+    Dim przelspr As Double
+    Dim predkoscspr As Double
+    Dim momentspr As Double
+    Dim a As Double
+    Dim f As Double
+    Dim M As Double
+    Dim vk As Double
+    Dim omega As Double
+    Dim pr As Double
+
+    'druga os, pionowa
+    Dim masa1 As Double
+    Dim droga1 As Double
+    Dim czas1 As Double
+    Dim promien1 As Double
+    Dim predkosc1 As Double
+    Dim wsptarcia1 As Double
+    Dim mocserwa1 As Double
+    Dim moment1 As Double
+    Dim przelozenie1 As Double
+    Dim przelspr1 As Double
+    Dim predkoscspr1 As Double
+    Dim momentspr1 As Double
+    Dim a1 As Double
+    Dim f1 As Double
+    Dim M1 As Double
+    Dim vk1 As Double
+    Dim omega1 As Double
+    Dim pr1 As Double
+
+#End Region
+
     Private Sub OtwórzPloikToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OtwórzPloikToolStripMenuItem.Click
         OpenFileDialog1.ShowDialog()
 
@@ -238,7 +284,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        pi = Math.PI
+        g = 9.81
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
