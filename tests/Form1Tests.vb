@@ -1,0 +1,103 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class Form1Tests
+    Implements IDisposable
+
+    Private ReadOnly okno As New Form1()
+
+    Public Sub New()
+        okno.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        okno.Dispose()
+    End Sub
+
+    ' Runs the action and returns the caption of the message box it shows, Nothing when none shows.
+    Private Function Komunikat(ByVal akcja As Action) As String
+        Dim tytul As String = Nothing
+        Dim zegar As New Timer With {.Interval = 50}
+        AddHandler zegar.Tick, Sub()
+                                   For Each okienko As Form In Application.OpenForms
+                                       If okienko IsNot okno Then
+                                           tytul = okienko.Text
+                                           okienko.Close()
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        zegar.Start()
+        akcja()
+        zegar.Dispose()
+        Return tytul
+    End Function
+
+    Private Shared Sub Wpisz(ByVal pola() As TextBox, ParamArray ByVal wartosci() As String)
+        For i = 0 To pola.Length - 1
+            pola(i).Text = wartosci(i)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Os1ObliczISprawdz()
+        ' a = 4*0,5/1² = 2; F = 10*2 + 10*9,81*0,1 = 29,81; M = F*0,05 = 1,4905; omega = 1/0,05 = 20;
+        ' n = 20*30/pi = 190,986; i = 1500/190,986 = 7,85; P = M*omega = 29,81; M/i = 0,19
+        Wpisz({okno.TextBox1, okno.TextBox2, okno.TextBox3, okno.TextBox4, okno.TextBox5, okno.TextBox6}, "10", "500", "1", "50", "1500", "0,1")
+        okno.Button1.PerformClick()
+        Assert.Equal({"29,81", "0,19", "7,85"}, {okno.TextBox12.Text, okno.TextBox11.Text, okno.TextBox10.Text})
+        ' i = 5: n*5 = 954,93; M/5 = 0,2981
+        okno.TextBox9.Text = "5"
+        okno.Button2.PerformClick()
+        Assert.Equal({"954,93", "0,3"}, {okno.TextBox8.Text, okno.TextBox7.Text})
+    End Sub
+
+    <Fact>
+    Public Sub Os2PionowaObliczISprawdz()
+        ' As axis 1, plus the weight: F = 29,81 + 10*9,81 = 127,91; M = 6,3955; P = 127,91; M/7,85 = 0,81
+        Wpisz({okno.TextBox24, okno.TextBox23, okno.TextBox22, okno.TextBox21, okno.TextBox20, okno.TextBox19}, "10", "500", "1", "50", "1500", "0,1")
+        okno.Button4.PerformClick()
+        Assert.Equal({"127,91", "0,81", "7,85"}, {okno.TextBox18.Text, okno.TextBox17.Text, okno.TextBox16.Text})
+        ' i = 5: 954,93 obr/min; M/5 = 1,2791
+        okno.TextBox15.Text = "5"
+        okno.Button3.PerformClick()
+        Assert.Equal({"954,93", "1,28"}, {okno.TextBox14.Text, okno.TextBox13.Text})
+    End Sub
+
+    <Fact>
+    Public Sub Os1ZeSrubaObliczISprawdz()
+        ' a = 4*0,2/1² = 0,8; F = 100*0,8 + 100*9,81*0,1 = 178,1; lead angle atan(0,005/(0,02*pi)), cos = 0,996849;
+        ' M = 178,1*0,996849*1*0,02/2 = 1,775388; omega = 0,4/0,005 = 80; n = 763,944; i = 3000/763,944 = 3,93;
+        ' P = M*80 = 142,03; M/3,93 = 0,45
+        Wpisz({okno.TextBox36, okno.TextBox35, okno.TextBox34, okno.TextBox33, okno.TextBox32, okno.TextBox31, okno.TextBox38, okno.TextBox37},
+              "100", "200", "1", "1", "3000", "0,1", "20", "5")
+        okno.Button6.PerformClick()
+        Assert.Equal({"142,03", "0,45", "3,93"}, {okno.TextBox30.Text, okno.TextBox29.Text, okno.TextBox28.Text})
+        ' i = 4: 763,944*4 = 3055,77; M/4 = 0,443847
+        okno.TextBox27.Text = "4"
+        okno.Button5.PerformClick()
+        Assert.Equal({"3055,77", "0,44"}, {okno.TextBox26.Text, okno.TextBox25.Text})
+    End Sub
+
+    <Fact>
+    Public Sub BledyWprowadzania()
+        ' "podaj" left in a checked box: a warning and no result.
+        Wpisz({okno.TextBox1, okno.TextBox2, okno.TextBox3, okno.TextBox5, okno.TextBox6}, "10", "500", "1", "1500", "0,1")
+        Assert.Equal("Uwaga", Komunikat(AddressOf okno.Button1.PerformClick))
+        Assert.Equal("", okno.TextBox12.Text)
+        Assert.Equal("Czeka", okno.ToolStripStatusLabel1.Text)
+
+        ' Sprawdź before Oblicz: a warning and no result.
+        okno.TextBox9.Text = "5"
+        Assert.Equal("Uwaga", Komunikat(AddressOf okno.Button2.PerformClick))
+        Assert.Equal("", okno.TextBox8.Text)
+
+        ' "sprawdź" left in the check box: a warning, and the next check needs a fresh Oblicz.
+        okno.TextBox4.Text = "50"
+        Assert.Null(Komunikat(AddressOf okno.Button1.PerformClick))
+        okno.TextBox9.Text = "sprawdź"
+        Assert.Equal("Uwaga", Komunikat(AddressOf okno.Button2.PerformClick))
+        Assert.Equal("", okno.TextBox8.Text)
+        Assert.Equal("Czeka", okno.ToolStripStatusLabel1.Text)
+    End Sub
+
+End Class
