@@ -212,14 +212,14 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 
 
         If ToolStripStatusLabel1.Text = "Obliczono" Then
             If TextBox42.Text <> "sprawdź" Then
                 przelspr2 = TextBox42.Text
-                predkoscspr2 = Format(pr2 * przelspr2, ".00")
-                momentspr2 = Format(M2 / przelspr2, ".00")
+                predkoscspr2 = Format(pr3 * przelspr2, ".00")
+                momentspr2 = Format(M3 / przelspr2, ".00")
 
                 TextBox41.Text = predkoscspr2
                 TextBox40.Text = momentspr2

@@ -124,16 +124,14 @@ Partial Public Class Form1
         TextBox31.Text = wsptarcia2
         TextBox38.Text = sredsruby * 1000
         TextBox37.Text = skoksruby * 1000
-        ' This second group of boxes gets the same masa2 set as the group above. The masa3 set is
-        ' kept in variables only.
-        TextBox52.Text = masa2
-        TextBox51.Text = droga2 * 1000
-        TextBox50.Text = czas2
-        TextBox49.Text = tarciesruby
-        TextBox48.Text = predkosc2
-        TextBox46.Text = wsptarcia2
-        TextBox39.Text = sredsruby * 1000
-        TextBox47.Text = skoksruby * 1000
+        TextBox52.Text = masa3
+        TextBox51.Text = droga3 * 1000
+        TextBox50.Text = czas3
+        TextBox49.Text = tarciesruby1
+        TextBox48.Text = predkosc3
+        TextBox46.Text = wsptarcia3
+        TextBox39.Text = sredsruby1 * 1000
+        TextBox47.Text = skoksruby1 * 1000
         FileClose(1)
         ' The menu item caption holds the last opened path so its click handler can reopen it.
         BrakToolStripMenuItem.Text = nazwa
@@ -262,7 +260,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Reopens the path stored in the caption but reads only the first six values, the masa set.
     ''' </summary>
-    Private Sub BrakToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BrakToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrakToolStripMenuItem.Click
         nazwa = BrakToolStripMenuItem.Text
         FileOpen(1, nazwa, OpenMode.Input)
         masa = Replace(LineInput(1), ".", ",")

@@ -100,4 +100,63 @@ Public Class Form1Tests
         Assert.Equal("Czeka", okno.ToolStripStatusLabel1.Text)
     End Sub
 
+    <Fact>
+    Public Sub Os2ZeSrubaObliczISprawdz()
+        ' As axis 1 with a screw, plus the weight: F = 178,1 + 100*9,81 = 1159,1; M = 1159,1*0,996849*0,01 = 11,554473;
+        ' P = M*80 = 924,36; M/3,93 = 2,94
+        Wpisz({okno.TextBox52, okno.TextBox51, okno.TextBox50, okno.TextBox49, okno.TextBox48, okno.TextBox46, okno.TextBox39, okno.TextBox47},
+              "100", "200", "1", "1", "3000", "0,1", "20", "5")
+        okno.Button8.PerformClick()
+        Assert.Equal({"924,36", "2,94", "3,93"}, {okno.TextBox45.Text, okno.TextBox44.Text, okno.TextBox43.Text})
+        ' i = 4: 3055,77 obr/min; M/4 = 2,888618
+        okno.TextBox42.Text = "4"
+        okno.Button7.PerformClick()
+        Assert.Equal({"3055,77", "2,89"}, {okno.TextBox41.Text, okno.TextBox40.Text})
+    End Sub
+
+    ' Sets the file name and raises FileOk, as the dialog does when its button is pressed.
+    Private Shared Sub Zatwierdz(ByVal dialog As FileDialog, ByVal plik As String)
+        dialog.FileName = plik
+        GetType(FileDialog).GetMethod("OnFileOk", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
+            .Invoke(dialog, {New ComponentModel.CancelEventArgs()})
+    End Sub
+
+    <Fact>
+    Public Sub ZapiszOtworzIPonownieOtworzPlik()
+        ' The 28 inputs in the order of the file.
+        Dim pola = Function(o As Form1) {o.TextBox1, o.TextBox2, o.TextBox3, o.TextBox4, o.TextBox5, o.TextBox6,
+            o.TextBox24, o.TextBox23, o.TextBox22, o.TextBox21, o.TextBox20, o.TextBox19,
+            o.TextBox36, o.TextBox35, o.TextBox34, o.TextBox33, o.TextBox32, o.TextBox31, o.TextBox38, o.TextBox37,
+            o.TextBox52, o.TextBox51, o.TextBox50, o.TextBox49, o.TextBox48, o.TextBox46, o.TextBox39, o.TextBox47}
+        Dim wartosci = {"10", "500", "1", "50", "1500", "0,1", "20", "300", "2", "40", "2000", "0,2",
+            "100", "200", "1", "1", "3000", "0,1", "20", "5", "50", "100", "0,5", "0,8", "2500", "0,15", "16", "4"}
+        Wpisz(pola(okno), wartosci)
+        For Each przycisk In {okno.Button1, okno.Button4, okno.Button6, okno.Button8}
+            przycisk.PerformClick()
+        Next
+        Dim plik = IO.Path.GetTempFileName()
+        Zatwierdz(okno.SaveFileDialog1, plik)
+
+        Using drugie As New Form1()
+            drugie.Show()
+            Zatwierdz(drugie.OpenFileDialog1, plik)
+            Assert.Equal(wartosci, pola(drugie).Select(Function(pole) pole.Text))
+            Assert.Equal(plik, drugie.BrakToolStripMenuItem.Text)
+
+            ' The reopen item reads axis 1 alone back from that path.
+            Wpisz(pola(drugie), Enumerable.Repeat("podaj", 28).ToArray())
+            drugie.BrakToolStripMenuItem.PerformClick()
+            Assert.Equal(wartosci.Take(6), pola(drugie).Take(6).Select(Function(pole) pole.Text))
+            Assert.Equal("podaj", drugie.TextBox24.Text)
+        End Using
+        IO.File.Delete(plik)
+    End Sub
+
+    <Fact>
+    Public Sub InfoIWyjscie()
+        Assert.Equal("O programie", Komunikat(AddressOf okno.InfoToolStripMenuItem.PerformClick))
+        okno.WyjścieToolStripMenuItem.PerformClick()
+        Assert.True(okno.IsDisposed)
+    End Sub
+
 End Class
