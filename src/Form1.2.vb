@@ -108,9 +108,9 @@ Partial Public Class Form1
             Dim kat As Double = Math.Atan(skoksruby / (sredsruby * pi))
             M2 = f2 * Math.Cos(kat) * tarciesruby * sredsruby / 2
             vk2 = a2 * czas2 / 2
-            ' The resulting omega is turned into screw rpm as n = omega*30/pi, treating it as
-            ' rad/s.
-            omega2 = vk2 / skoksruby
+            ' Speed over pitch gives screw revolutions per second; times 2*pi it is rad/s, which
+            ' n = omega*30/pi turns into screw rpm.
+            omega2 = 2 * pi * vk2 / skoksruby
             pr2 = omega2 * 30 / pi
             ' Format to ".00" and back to Double rounds to two decimals, e.g. 12.3456 becomes
             ' 12.35. The moment below divides by this rounded ratio, so a ratio under 0.005
@@ -196,7 +196,7 @@ Partial Public Class Form1
             Dim kat As Double = Math.Atan(skoksruby1 / (sredsruby1 * pi))
             M3 = f3 * Math.Cos(kat) * tarciesruby1 * sredsruby1 / 2
             vk3 = a3 * czas3 / 2
-            omega3 = vk3 / skoksruby1
+            omega3 = 2 * pi * vk3 / skoksruby1
             pr3 = omega3 * 30 / pi
             przelozenie3 = Format(predkosc3 / pr3, ".00")
             mocserwa3 = Format(M3 * omega3, ".00")

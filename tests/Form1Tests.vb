@@ -63,17 +63,17 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Os1ZeSrubaObliczISprawdz()
-        ' a = 4*0,2/1² = 0,8; F = 100*0,8 + 100*9,81*0,1 = 178,1; lead angle atan(0,005/(0,02*pi)), cos = 0,996849;
-        ' M = 178,1*0,996849*1*0,02/2 = 1,775388; omega = 0,4/0,005 = 80; n = 763,944; i = 3000/763,944 = 3,93;
-        ' P = M*80 = 142,03; M/3,93 = 0,45
+        ' a = 4*0,2/1² = 0,8; F = 100*0,8 + 100*9,81*0,1 = 178,1; lead angle atan(0,01/(0,02*pi)), cos = 0,987570;
+        ' M = 178,1*0,987570*1*0,02/2 = 1,758863; omega = 2*pi*0,4/0,01 = 251,327 rad/s; n = 2400; i = 3000/2400 = 1,25;
+        ' P = M*omega = 442,05; M/1,25 = 1,41
         Wpisz({okno.TextBox36, okno.TextBox35, okno.TextBox34, okno.TextBox33, okno.TextBox32, okno.TextBox31, okno.TextBox38, okno.TextBox37},
-              "100", "200", "1", "1", "3000", "0,1", "20", "5")
+              "100", "200", "1", "1", "3000", "0,1", "20", "10")
         okno.Button6.PerformClick()
-        Assert.Equal({"142,03", "0,45", "3,93"}, {okno.TextBox30.Text, okno.TextBox29.Text, okno.TextBox28.Text})
-        ' i = 4: 763,944*4 = 3055,77; M/4 = 0,443847
+        Assert.Equal({"442,05", "1,41", "1,25"}, {okno.TextBox30.Text, okno.TextBox29.Text, okno.TextBox28.Text})
+        ' i = 4: 2400*4 = 9600; M/4 = 0,439716
         okno.TextBox27.Text = "4"
         okno.Button5.PerformClick()
-        Assert.Equal({"3055,77", "0,44"}, {okno.TextBox26.Text, okno.TextBox25.Text})
+        Assert.Equal({"9600", "0,44"}, {okno.TextBox26.Text, okno.TextBox25.Text})
     End Sub
 
     <Fact>
@@ -100,16 +100,16 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Os2ZeSrubaObliczISprawdz()
-        ' As axis 1 with a screw, plus the weight: F = 178,1 + 100*9,81 = 1159,1; M = 1159,1*0,996849*0,01 = 11,554473;
-        ' P = M*80 = 924,36; M/3,93 = 2,94
+        ' As axis 1 with a screw, plus the weight: F = 178,1 + 100*9,81 = 1159,1; M = 1159,1*0,987570*0,01 = 11,446930;
+        ' P = M*251,327 = 2876,93; M/1,25 = 9,16
         Wpisz({okno.TextBox52, okno.TextBox51, okno.TextBox50, okno.TextBox49, okno.TextBox48, okno.TextBox46, okno.TextBox39, okno.TextBox47},
-              "100", "200", "1", "1", "3000", "0,1", "20", "5")
+              "100", "200", "1", "1", "3000", "0,1", "20", "10")
         okno.Button8.PerformClick()
-        Assert.Equal({"924,36", "2,94", "3,93"}, {okno.TextBox45.Text, okno.TextBox44.Text, okno.TextBox43.Text})
-        ' i = 4: 3055,77 obr/min; M/4 = 2,888618
+        Assert.Equal({"2876,93", "9,16", "1,25"}, {okno.TextBox45.Text, okno.TextBox44.Text, okno.TextBox43.Text})
+        ' i = 4: 9600 obr/min; M/4 = 2,861732
         okno.TextBox42.Text = "4"
         okno.Button7.PerformClick()
-        Assert.Equal({"3055,77", "2,89"}, {okno.TextBox41.Text, okno.TextBox40.Text})
+        Assert.Equal({"9600", "2,86"}, {okno.TextBox41.Text, okno.TextBox40.Text})
     End Sub
 
     ' Sets the file name and raises FileOk, as the dialog does when its button is pressed.
