@@ -114,6 +114,7 @@ Partial Class Form1
         Me.OtwórzPloikToolStripMenuItem.Text = "Otwórz plik"
         Me.ZapiszPlikToolStripMenuItem.Text = "Zapisz plik"
         Me.BrakToolStripMenuItem.Text = "Brak"
+        Me.BrakToolStripMenuItem.Enabled = False
         Me.WyjścieToolStripMenuItem.Text = "Wyjście"
         Me.InfoToolStripMenuItem.Text = "Info"
         Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1})

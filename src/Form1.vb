@@ -70,71 +70,75 @@ Partial Public Class Form1
         ' The read order must match the save handler exactly: four sets of 6, 6, 8 and 8 values.
         ' Lengths are stored in millimetres and converted to metres here.
         FileOpen(1, nazwa, OpenMode.Input)
-        ' Write/WriteLine always store a period as the decimal sign. Each value is switched to a
-        ' comma before the implicit conversion, which expects a culture that uses a comma.
-        masa = Replace(LineInput(1), ".", ",")
-        droga = Replace(LineInput(1), ".", ",") / 1000
-        czas = Replace(LineInput(1), ".", ",")
-        promien = Replace(LineInput(1), ".", ",") / 1000
-        predkosc = Replace(LineInput(1), ".", ",")
-        wsptarcia = Replace(LineInput(1), ".", ",")
+        Try
+            ' Write/WriteLine always store a period as the decimal sign. Each value is switched to a
+            ' comma before the implicit conversion, which expects a culture that uses a comma.
+            masa = Replace(LineInput(1), ".", ",")
+            droga = Replace(LineInput(1), ".", ",") / 1000
+            czas = Replace(LineInput(1), ".", ",")
+            promien = Replace(LineInput(1), ".", ",") / 1000
+            predkosc = Replace(LineInput(1), ".", ",")
+            wsptarcia = Replace(LineInput(1), ".", ",")
 
-        masa1 = Replace(LineInput(1), ".", ",")
-        droga1 = Replace(LineInput(1), ".", ",") / 1000
-        czas1 = Replace(LineInput(1), ".", ",")
-        promien1 = Replace(LineInput(1), ".", ",") / 1000
-        predkosc1 = Replace(LineInput(1), ".", ",")
-        wsptarcia1 = Replace(LineInput(1), ".", ",")
+            masa1 = Replace(LineInput(1), ".", ",")
+            droga1 = Replace(LineInput(1), ".", ",") / 1000
+            czas1 = Replace(LineInput(1), ".", ",")
+            promien1 = Replace(LineInput(1), ".", ",") / 1000
+            predkosc1 = Replace(LineInput(1), ".", ",")
+            wsptarcia1 = Replace(LineInput(1), ".", ",")
 
-        masa2 = Replace(LineInput(1), ".", ",")
-        droga2 = Replace(LineInput(1), ".", ",") / 1000
-        czas2 = Replace(LineInput(1), ".", ",")
-        tarciesruby = Replace(LineInput(1), ".", ",")
-        predkosc2 = Replace(LineInput(1), ".", ",")
-        wsptarcia2 = Replace(LineInput(1), ".", ",")
-        sredsruby = Replace(LineInput(1), ".", ",") / 1000
-        skoksruby = Replace(LineInput(1), ".", ",") / 1000
+            masa2 = Replace(LineInput(1), ".", ",")
+            droga2 = Replace(LineInput(1), ".", ",") / 1000
+            czas2 = Replace(LineInput(1), ".", ",")
+            tarciesruby = Replace(LineInput(1), ".", ",")
+            predkosc2 = Replace(LineInput(1), ".", ",")
+            wsptarcia2 = Replace(LineInput(1), ".", ",")
+            sredsruby = Replace(LineInput(1), ".", ",") / 1000
+            skoksruby = Replace(LineInput(1), ".", ",") / 1000
 
-        masa3 = Replace(LineInput(1), ".", ",")
-        droga3 = Replace(LineInput(1), ".", ",") / 1000
-        czas3 = Replace(LineInput(1), ".", ",")
-        tarciesruby1 = Replace(LineInput(1), ".", ",")
-        predkosc3 = Replace(LineInput(1), ".", ",")
-        wsptarcia3 = Replace(LineInput(1), ".", ",")
-        sredsruby1 = Replace(LineInput(1), ".", ",") / 1000
-        skoksruby1 = Replace(LineInput(1), ".", ",") / 1000
+            masa3 = Replace(LineInput(1), ".", ",")
+            droga3 = Replace(LineInput(1), ".", ",") / 1000
+            czas3 = Replace(LineInput(1), ".", ",")
+            tarciesruby1 = Replace(LineInput(1), ".", ",")
+            predkosc3 = Replace(LineInput(1), ".", ",")
+            wsptarcia3 = Replace(LineInput(1), ".", ",")
+            sredsruby1 = Replace(LineInput(1), ".", ",") / 1000
+            skoksruby1 = Replace(LineInput(1), ".", ",") / 1000
 
-        TextBox1.Text = masa
-        TextBox2.Text = droga * 1000
-        TextBox3.Text = czas
-        TextBox4.Text = promien * 1000
-        TextBox5.Text = predkosc
-        TextBox6.Text = wsptarcia
-        TextBox24.Text = masa1
-        TextBox23.Text = droga1 * 1000
-        TextBox22.Text = czas1
-        TextBox21.Text = promien1 * 1000
-        TextBox20.Text = predkosc1
-        TextBox19.Text = wsptarcia1
-        TextBox36.Text = masa2
-        TextBox35.Text = droga2 * 1000
-        TextBox34.Text = czas2
-        TextBox33.Text = tarciesruby
-        TextBox32.Text = predkosc2
-        TextBox31.Text = wsptarcia2
-        TextBox38.Text = sredsruby * 1000
-        TextBox37.Text = skoksruby * 1000
-        TextBox52.Text = masa3
-        TextBox51.Text = droga3 * 1000
-        TextBox50.Text = czas3
-        TextBox49.Text = tarciesruby1
-        TextBox48.Text = predkosc3
-        TextBox46.Text = wsptarcia3
-        TextBox39.Text = sredsruby1 * 1000
-        TextBox47.Text = skoksruby1 * 1000
-        FileClose(1)
+            TextBox1.Text = masa
+            TextBox2.Text = droga * 1000
+            TextBox3.Text = czas
+            TextBox4.Text = promien * 1000
+            TextBox5.Text = predkosc
+            TextBox6.Text = wsptarcia
+            TextBox24.Text = masa1
+            TextBox23.Text = droga1 * 1000
+            TextBox22.Text = czas1
+            TextBox21.Text = promien1 * 1000
+            TextBox20.Text = predkosc1
+            TextBox19.Text = wsptarcia1
+            TextBox36.Text = masa2
+            TextBox35.Text = droga2 * 1000
+            TextBox34.Text = czas2
+            TextBox33.Text = tarciesruby
+            TextBox32.Text = predkosc2
+            TextBox31.Text = wsptarcia2
+            TextBox38.Text = sredsruby * 1000
+            TextBox37.Text = skoksruby * 1000
+            TextBox52.Text = masa3
+            TextBox51.Text = droga3 * 1000
+            TextBox50.Text = czas3
+            TextBox49.Text = tarciesruby1
+            TextBox48.Text = predkosc3
+            TextBox46.Text = wsptarcia3
+            TextBox39.Text = sredsruby1 * 1000
+            TextBox47.Text = skoksruby1 * 1000
+        Finally
+            FileClose(1)
+        End Try
         ' The menu item caption holds the last opened path so its click handler can reopen it.
         BrakToolStripMenuItem.Text = nazwa
+        BrakToolStripMenuItem.Enabled = True
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -263,21 +267,24 @@ Partial Public Class Form1
     Private Sub BrakToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrakToolStripMenuItem.Click
         nazwa = BrakToolStripMenuItem.Text
         FileOpen(1, nazwa, OpenMode.Input)
-        masa = Replace(LineInput(1), ".", ",")
-        droga = Replace(LineInput(1), ".", ",") / 1000
-        czas = Replace(LineInput(1), ".", ",")
-        promien = Replace(LineInput(1), ".", ",") / 1000
-        predkosc = Replace(LineInput(1), ".", ",")
-        wsptarcia = Replace(LineInput(1), ".", ",")
+        Try
+            masa = Replace(LineInput(1), ".", ",")
+            droga = Replace(LineInput(1), ".", ",") / 1000
+            czas = Replace(LineInput(1), ".", ",")
+            promien = Replace(LineInput(1), ".", ",") / 1000
+            predkosc = Replace(LineInput(1), ".", ",")
+            wsptarcia = Replace(LineInput(1), ".", ",")
 
-        TextBox1.Text = masa
-        TextBox2.Text = droga * 1000
-        TextBox3.Text = czas
-        TextBox4.Text = promien * 1000
-        TextBox5.Text = predkosc
-        TextBox6.Text = wsptarcia
+            TextBox1.Text = masa
+            TextBox2.Text = droga * 1000
+            TextBox3.Text = czas
+            TextBox4.Text = promien * 1000
+            TextBox5.Text = predkosc
+            TextBox6.Text = wsptarcia
 
-        FileClose(1)
+        Finally
+            FileClose(1)
+        End Try
 
     End Sub
 

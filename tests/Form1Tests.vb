@@ -121,6 +121,8 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ZapiszOtworzIPonownieOtworzPlik()
+        ' Before any file is opened the reopen item does nothing.
+        okno.BrakToolStripMenuItem.PerformClick()
         ' The 28 inputs in the order of the file.
         Dim pola = Function(o As Form1) {o.TextBox1, o.TextBox2, o.TextBox3, o.TextBox4, o.TextBox5, o.TextBox6,
             o.TextBox24, o.TextBox23, o.TextBox22, o.TextBox21, o.TextBox20, o.TextBox19,
