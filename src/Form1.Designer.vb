@@ -95,7 +95,7 @@ Partial Class Form1
         Me.TextBox40 = New System.Windows.Forms.TextBox
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.PlikToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.OtwórzPloikToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.OtwórzPlikToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ZapiszPlikToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.BrakToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.WyjścieToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -109,9 +109,9 @@ Partial Class Form1
         Me.StatusStrip1.SuspendLayout()
         Me.SuspendLayout()
         Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PlikToolStripMenuItem, Me.InfoToolStripMenuItem})
-        Me.PlikToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OtwórzPloikToolStripMenuItem, Me.ZapiszPlikToolStripMenuItem, Me.BrakToolStripMenuItem, Me.WyjścieToolStripMenuItem})
+        Me.PlikToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OtwórzPlikToolStripMenuItem, Me.ZapiszPlikToolStripMenuItem, Me.BrakToolStripMenuItem, Me.WyjścieToolStripMenuItem})
         Me.PlikToolStripMenuItem.Text = "Plik"
-        Me.OtwórzPloikToolStripMenuItem.Text = "Otwórz plik"
+        Me.OtwórzPlikToolStripMenuItem.Text = "Otwórz plik"
         Me.ZapiszPlikToolStripMenuItem.Text = "Zapisz plik"
         Me.BrakToolStripMenuItem.Text = "Brak"
         Me.BrakToolStripMenuItem.Enabled = False
@@ -340,7 +340,7 @@ Partial Class Form1
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents PlikToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OtwórzPloikToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OtwórzPlikToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ZapiszPlikToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BrakToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WyjścieToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

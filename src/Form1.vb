@@ -54,7 +54,7 @@ Partial Public Class Form1
 
 #End Region
 
-    Private Sub OtwórzPloikToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OtwórzPloikToolStripMenuItem.Click
+    Private Sub OtwórzPlikToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OtwórzPlikToolStripMenuItem.Click
         OpenFileDialog1.ShowDialog()
 
     End Sub
