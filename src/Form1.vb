@@ -181,12 +181,6 @@ Partial Public Class Form1
 
     Private Sub SaveFileDialog1_FileOk_1(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
 
-        Dim x As Integer
-        Dim y As Integer
-        Dim dane(50) As String
-        x = 0
-        y = 0
-
         nazwa = SaveFileDialog1.FileName
         ' Output mode replaces any existing file. Lengths are written back in millimetres so that
         ' loading restores the same units.
